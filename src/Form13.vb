@@ -1,0 +1,27 @@
+Public Class Form13
+    Private Sub FixedBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles FixedBindingNavigatorSaveItem.Click
+        Try
+            Me.Validate()
+            ' EndEdit commits the row being edited into the DataTable; without it UpdateAll would
+            ' not see the typed values.
+            Me.FixedBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
+        Catch ex As Exception
+            ' Any exception from saving shows this same warning, not only empty fields.
+            MessageBox.Show("Empty fields, field must be entered", "Cyratro Establishment", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+
+        End Try
+    End Sub
+
+    Private Sub Form13_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Me.Validate()
+        Me.FixedBindingSource.AddNew()
+        Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
+        MessageBox.Show("Click the Save icon on the upper right to add record", "Cyratro Establishment", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        MyBase.Show()
+        Me.Hide()
+    End Sub
+End Class

@@ -1,0 +1,31 @@
+Public Class Form15
+    Private Sub FixedBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+        Me.Validate()
+        Me.FixedBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
+
+    End Sub
+
+    Private Sub Form15_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The caller must set Tag to the fixed ID before this form first shows; Load runs once, so
+        ' later Tag changes never reload.
+        Dim fix As String = Me.Tag
+        Me.FixedTableAdapter.FillByFID(Me.Land_Management_SystemDataSet.Fixed, fix)
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+    End Sub
+
+    Private Sub MenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuToolStripMenuItem.Click
+        Form3.Show()
+        ' Hiding keeps this instance and its loaded record.
+        Me.Hide()
+    End Sub
+
+    Private Sub PreviousToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PreviousToolStripMenuItem.Click
+        Form12.Show()
+        Me.Hide()
+    End Sub
+End Class

@@ -1,0 +1,49 @@
+Public Class Form9
+    Private Sub General_LandsBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+        Me.Validate()
+        Me.General_LandsBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
+
+    End Sub
+
+    Private Sub Form9_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The calling screen must set Tag to the land ID before this form first loads.
+        Dim receivedValue As String = CStr(Me.Tag)
+
+        Me.General_LandsTableAdapter.FillByGID(Me.Land_Management_SystemDataSet.General_Lands, receivedValue)
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub PrintPreviewDialog1_Load(sender As Object, e As EventArgs) Handles PrintPreviewDialog1.Load
+
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim font1 As New Font("Arial", 16, FontStyle.Regular)
+        Dim receivedValue As String = CStr(Me.Tag)
+
+        ' FillByGID refills the table for this ID, and its return value is the number of rows
+        ' loaded, so that count is the text drawn.
+        Dim text As String = CStr(Me.General_LandsTableAdapter.FillByGID(Me.Land_Management_SystemDataSet.General_Lands, receivedValue))
+
+        e.Graphics.DrawString(text, font1, Brushes.Black, 100, 100)
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs)
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+        ' Hiding rather than closing keeps this form and its loaded record alive.
+        Form3.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub PreviousToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PreviousToolStripMenuItem.Click
+        Form4.Show()
+        Me.Hide()
+    End Sub
+End Class
