@@ -200,6 +200,7 @@ Partial Class Form12
         '
         'FixedDataGridView
         '
+        Me.FixedDataGridView.AllowUserToAddRows = False
         Me.FixedDataGridView.AutoGenerateColumns = False
         Me.FixedDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.FixedDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.Preview})

@@ -1,8 +1,8 @@
 Public Class Form12
     Private Sub FixedBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FixedBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit the cell or row still being edited; without them UpdateAll
-        ' would skip it.
-        Me.Validate()
+        ' ValidateChildren and EndEdit commit the cell or row still being edited; without them
+        ' UpdateAll would skip it.
+        Me.ValidateChildren()
         Me.FixedBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
 

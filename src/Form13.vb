@@ -1,7 +1,7 @@
 Public Class Form13
     Private Sub FixedBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles FixedBindingNavigatorSaveItem.Click
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             ' EndEdit commits the row being edited into the DataTable; without it UpdateAll would
             ' not see the typed values.
             Me.FixedBindingSource.EndEdit()
@@ -21,7 +21,7 @@ Public Class Form13
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
-        MyBase.Show()
+        Form3.Show()
         Me.Hide()
     End Sub
 End Class

@@ -2,9 +2,9 @@ Public Class Form2
     Private Sub For_SaleBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles For_SaleBindingNavigatorSaveItem.Click
         Try
 
-            ' Validate pushes the focused box's pending text into the bound row; without it the
-            ' last field typed could be missing when EndEdit commits.
-            Me.Validate()
+            ' ValidateChildren pushes the boxes' pending text into the bound row (Mono's Validate does
+            ' nothing); without it the last field typed would be missing when EndEdit commits.
+            Me.ValidateChildren()
             Me.For_SaleBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
             Form3.Show()

@@ -164,6 +164,7 @@ Partial Class Form4
         '
         'General_LandsDataGridView
         '
+        Me.General_LandsDataGridView.AllowUserToAddRows = False
         Me.General_LandsDataGridView.AutoGenerateColumns = False
         Me.General_LandsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.General_LandsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewCheckBoxColumn1, Me.Preview})

@@ -183,6 +183,7 @@ Partial Class Form5
         '
         'For_SaleDataGridView
         '
+        Me.For_SaleDataGridView.AllowUserToAddRows = False
         Me.For_SaleDataGridView.AutoGenerateColumns = False
         Me.For_SaleDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.For_SaleDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.Preview})

@@ -181,6 +181,7 @@ Partial Class Form6
         '
         'RegistrationDataGridView
         '
+        Me.RegistrationDataGridView.AllowUserToAddRows = False
         Me.RegistrationDataGridView.AutoGenerateColumns = False
         Me.RegistrationDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.RegistrationDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.Preview})

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 
 Public Class Form7
-    Dim con As New OleDbConnection
+    Dim con As OleDbConnection
     Dim ds As New DataSet
     Dim da As New OleDbDataAdapter
     Dim sql, conString As String
@@ -11,9 +11,9 @@ Public Class Form7
                                                             e As EventArgs) Handles General_LandsBindingNavigatorSaveItem.Click
 
         Try
-            ' Validate pushes the focused box's text into the row; EndEdit then commits the new
+            ' ValidateChildren pushes the boxes' text into the row; EndEdit then commits the new
             ' row so UpdateAll inserts it.
-            Me.Validate()
+            Me.ValidateChildren()
             Me.General_LandsBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
             Form3.Show()

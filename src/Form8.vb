@@ -1,8 +1,8 @@
 Public Class Form8
     Private Sub RegistrationBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles RegistrationBindingNavigatorSaveItem.Click
         Try
-            Me.Validate()
-            ' Validate and EndEdit commit the typed values into the bound row first, or UpdateAll
+            Me.ValidateChildren()
+            ' ValidateChildren and EndEdit commit the typed values into the bound row first, or UpdateAll
             ' misses them.
             Me.RegistrationBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)

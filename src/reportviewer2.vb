@@ -1,0 +1,6 @@
+Public Class reportviewer2
+    Private Sub reportviewer2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.FixedTableAdapter.Fill(Me.Land_Management_SystemDataSet.Fixed)
+        Me.ReportViewer1.RefreshReport()
+    End Sub
+End Class
