@@ -19,11 +19,11 @@ Public Class Form10
 
     Private Sub MenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuToolStripMenuItem.Click
         Form3.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub PreviousToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PreviousToolStripMenuItem.Click
         Form5.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

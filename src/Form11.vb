@@ -19,13 +19,13 @@ Public Class Form11
 
     Private Sub MenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuToolStripMenuItem.Click
         Form3.Show()
-        Me.Hide()
+        Me.Close()
 
     End Sub
 
     Private Sub PreviousToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PreviousToolStripMenuItem.Click
         Form6.Show()
-        Me.Hide()
+        Me.Close()
 
 
     End Sub

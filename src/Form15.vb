@@ -20,12 +20,12 @@ Public Class Form15
 
     Private Sub MenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuToolStripMenuItem.Click
         Form3.Show()
-        ' Hiding keeps this instance and its loaded record.
-        Me.Hide()
+        ' Closing ends this preview's ShowDialog; Mono keeps a hidden modal form running.
+        Me.Close()
     End Sub
 
     Private Sub PreviousToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PreviousToolStripMenuItem.Click
         Form12.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

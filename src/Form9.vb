@@ -37,13 +37,13 @@ Public Class Form9
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
-        ' Hiding rather than closing keeps this form and its loaded record alive.
+        ' Closing ends this preview's ShowDialog; Mono keeps a hidden modal form running.
         Form3.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub PreviousToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PreviousToolStripMenuItem.Click
         Form4.Show()
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

@@ -16,7 +16,6 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Land_Management_System.db")> _
         Public ReadOnly Property Land_Management_SystemConnectionString() As String
             Get

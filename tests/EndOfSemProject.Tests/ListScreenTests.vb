@@ -16,8 +16,8 @@ Public Class ListScreenTests
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(0).Value)).ToArray()
     End Function
 
-    'Shows both rows, finds the second by its ID and previews it, then searches an empty ID, which
-    'warns and empties the grid. Returns what the preview form read.
+    'Shows both rows, finds the second by its ID and previews it, going back with Previous, then
+    'searches an empty ID, which warns and empties the grid. Returns what the preview form read.
     Private Shared Function ListSearchAndPreview(ByVal ui As Ui, ByVal screen As Form, ByVal grid As DataGridView, ByVal idBox As ToolStripTextBox,
                                                  ByVal search As ToolStripButton, ByVal previewColumn As Integer, ByVal read As Func(Of Form, String)) As String
         screen.Show()
@@ -27,8 +27,12 @@ Public Class ListScreenTests
         search.PerformClick()
         Assert.Equal({id}, Ids(grid))
         Dim previewed As String = Nothing
-        ui.OnDialog = Sub(dialog) previewed = read(dialog)
+        ui.OnDialog = Sub(dialog)
+                          previewed = read(dialog)
+                          CType(dialog.MainMenuStrip.Items("PreviousToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                      End Sub
         Ui.ClickCell(grid, previewColumn, 0)
+        Assert.True(screen.Visible)
         idBox.Text = ""
         search.PerformClick()
         Assert.Equal(0, grid.Rows.Count)

@@ -6,7 +6,7 @@ Imports System.Threading
 
 'Runs a test's steps on a UI thread of its own, where the forms' default instances start fresh,
 'and closes each modal window the steps open: a message box, whose text it keeps, or a dialog,
-'which it first hands to the test.
+'which it first hands to the test. A modal window left hidden is noted among the messages.
 Friend NotInheritable Class Ui
 
     Friend ReadOnly Messages As New List(Of String)
@@ -47,14 +47,19 @@ Friend NotInheritable Class Ui
 
     Private Sub CloseModal(ByVal sender As Object, ByVal e As EventArgs)
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not form.Visible OrElse Not form.Modal Then
+            If Not form.Modal Then
                 Continue For
             End If
             Dim text As FieldInfo = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text IsNot Nothing Then
                 Messages.Add(CStr(text.GetValue(form)))
+            ElseIf Not form.Visible Then
+                Messages.Add(form.Name & " is hidden but still modal")
             ElseIf OnDialog IsNot Nothing Then
                 OnDialog(form)
+                If Not form.Visible Then
+                    Continue For
+                End If
             End If
             form.Close()
         Next

@@ -1,0 +1,27 @@
+Public Class ReportTests
+
+    <Fact>
+    Public Sub EachPrintItemOpensItsReportWithEveryRowOfItsTable()
+        Database.UseFresh()
+        Database.Execute("INSERT INTO [General Lands] ([Land_ID]) VALUES ('L1'); INSERT INTO [General Lands] ([Land_ID]) VALUES ('L2');
+                          INSERT INTO [For Sale] ([Sale_ID]) VALUES ('S1'); INSERT INTO [Registration] ([REG_ID]) VALUES ('R1');
+                          INSERT INTO [Fixed] ([Fixed_ID]) VALUES ('F1'); INSERT INTO [Fixed] ([Fixed_ID]) VALUES ('F2')")
+        Ui.Run(
+            Sub(ui)
+                'A row added after the list screen loaded is in the report too.
+                My.MyProject.Forms.Form4.Show()
+                Database.Execute("INSERT INTO [General Lands] ([Land_ID]) VALUES ('L3')")
+                Dim printShows As Action(Of ToolStripMenuItem, Func(Of Form), String()) =
+                    Sub(item, report, ids)
+                        item.PerformClick()
+                        Assert.True(report.Invoke().Visible)
+                        Dim viewer = report.Invoke().Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer)().Single()
+                        Assert.Equal(ids, ListScreenTests.Ids(viewer.Controls.OfType(Of DataGridView)().Single()))
+                    End Sub
+                printShows(My.MyProject.Forms.Form4.ToolStripMenuItem1, Function() My.MyProject.Forms.Reportvieweer, {"L1", "L2", "L3"})
+                printShows(My.MyProject.Forms.Form5.PrintToolStripMenuItem, Function() My.MyProject.Forms.reportviewer, {"S1"})
+                printShows(My.MyProject.Forms.Form6.ToolStripMenuItem2, Function() My.MyProject.Forms.reportviewer1, {"R1"})
+                printShows(My.MyProject.Forms.Form12.PrintToolStripMenuItem, Function() My.MyProject.Forms.reportviewer2, {"F1", "F2"})
+            End Sub)
+    End Sub
+End Class
