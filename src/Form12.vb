@@ -1,8 +1,9 @@
 Public Class Form12
     Private Sub FixedBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FixedBindingNavigatorSaveItem.Click
-        ' ValidateChildren and EndEdit commit the cell or row still being edited; without them
-        ' UpdateAll would skip it.
-        Me.ValidateChildren()
+        ' Validate and EndEdit commit the cell or row still being edited; without them UpdateAll
+        ' would skip it. Mono's Validate does nothing, so the grid ends its cell edit itself.
+        Me.Validate()
+        Me.FixedDataGridView.EndEdit()
         Me.FixedBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
 

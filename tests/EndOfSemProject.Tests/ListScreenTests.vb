@@ -93,9 +93,11 @@ Public Class ListScreenTests
                 screen.BindingNavigatorAddNewItem.PerformClick()
                 grid.Rows(2).Cells(0).Value = "F3"
                 grid.Rows(2).Cells(2).Value = "Ho"
-                grid.Rows(0).Cells(2).Value = "Accra North"
                 screen.FixedBindingSource.Position = 1
                 screen.BindingNavigatorDeleteItem.PerformClick()
+                grid.CurrentCell = grid.Rows(0).Cells(2)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = "Accra North"
                 screen.FixedBindingNavigatorSaveItem.PerformClick()
             End Sub)
         Ui.Run(
