@@ -15,8 +15,6 @@ Namespace Land_Management_SystemDataSetTableAdapters
 
         Private _connection As SqliteConnection
 
-        Private _transaction As SqliteTransaction
-
         Private _clearBeforeFill As Boolean = True
 
         Protected Sub New(ByVal table As Global.System.Data.DataTable, ByVal keyColumn As String)
@@ -53,12 +51,8 @@ Namespace Land_Management_SystemDataSetTableAdapters
             End Set
         End Property
 
-        Friend Property Transaction() As SqliteTransaction
-            Get
-                Return Me._transaction
-            End Get
+        Friend WriteOnly Property Transaction() As SqliteTransaction
             Set(ByVal value As SqliteTransaction)
-                Me._transaction = value
                 For Each command As SqliteCommand In Me.Commands
                     command.Transaction = value
                 Next
@@ -80,12 +74,19 @@ Namespace Land_Management_SystemDataSetTableAdapters
             End Set
         End Property
 
-        'Loads every row, or with a key only the row whose ID equals it; returns the number of rows loaded.
-        Protected Function FillRows(ByVal dataTable As Global.System.Data.DataTable, ByVal key As String, ByVal byKey As Boolean) As Integer
-            Me._adapter.SelectCommand = Me._commandCollection(If(byKey, 1, 0))
-            If byKey Then
-                Me._adapter.SelectCommand.Parameters(0).Value = If(key Is Nothing, CObj(Global.System.DBNull.Value), key)
-            End If
+        'Loads every row; returns the number of rows loaded.
+        Protected Function FillAll(ByVal dataTable As Global.System.Data.DataTable) As Integer
+            Return Me.FillWith(dataTable, Me._commandCollection(0))
+        End Function
+
+        'Loads the row whose ID equals the key; returns the number of rows loaded.
+        Protected Function FillByKey(ByVal dataTable As Global.System.Data.DataTable, ByVal key As String) As Integer
+            Me._commandCollection(1).Parameters(0).Value = If(key Is Nothing, CObj(Global.System.DBNull.Value), key)
+            Return Me.FillWith(dataTable, Me._commandCollection(1))
+        End Function
+
+        Private Function FillWith(ByVal dataTable As Global.System.Data.DataTable, ByVal command As SqliteCommand) As Integer
+            Me._adapter.SelectCommand = command
             If Me.ClearBeforeFill Then
                 dataTable.Clear()
             End If
@@ -111,11 +112,11 @@ Namespace Land_Management_SystemDataSetTableAdapters
         End Sub
 
         Public Overridable Function Fill(ByVal dataTable As Land_Management_SystemDataSet.For_SaleDataTable) As Integer
-            Return Me.FillRows(dataTable, Nothing, False)
+            Return Me.FillAll(dataTable)
         End Function
 
         Public Overridable Function FillBySID(ByVal dataTable As Land_Management_SystemDataSet.For_SaleDataTable, ByVal Sale_ID As String) As Integer
-            Return Me.FillRows(dataTable, Sale_ID, True)
+            Return Me.FillByKey(dataTable, Sale_ID)
         End Function
     End Class
 
@@ -132,11 +133,11 @@ Namespace Land_Management_SystemDataSetTableAdapters
         End Sub
 
         Public Overridable Function Fill(ByVal dataTable As Land_Management_SystemDataSet.General_LandsDataTable) As Integer
-            Return Me.FillRows(dataTable, Nothing, False)
+            Return Me.FillAll(dataTable)
         End Function
 
         Public Overridable Function FillByGID(ByVal dataTable As Land_Management_SystemDataSet.General_LandsDataTable, ByVal Land_ID As String) As Integer
-            Return Me.FillRows(dataTable, Land_ID, True)
+            Return Me.FillByKey(dataTable, Land_ID)
         End Function
     End Class
 
@@ -153,11 +154,11 @@ Namespace Land_Management_SystemDataSetTableAdapters
         End Sub
 
         Public Overridable Function Fill(ByVal dataTable As Land_Management_SystemDataSet.RegistrationDataTable) As Integer
-            Return Me.FillRows(dataTable, Nothing, False)
+            Return Me.FillAll(dataTable)
         End Function
 
         Public Overridable Function FillByRID(ByVal dataTable As Land_Management_SystemDataSet.RegistrationDataTable, ByVal REG_ID As String) As Integer
-            Return Me.FillRows(dataTable, REG_ID, True)
+            Return Me.FillByKey(dataTable, REG_ID)
         End Function
     End Class
 
@@ -174,11 +175,11 @@ Namespace Land_Management_SystemDataSetTableAdapters
         End Sub
 
         Public Overridable Function Fill(ByVal dataTable As Land_Management_SystemDataSet.FixedDataTable) As Integer
-            Return Me.FillRows(dataTable, Nothing, False)
+            Return Me.FillAll(dataTable)
         End Function
 
         Public Overridable Function FillByFID(ByVal dataTable As Land_Management_SystemDataSet.FixedDataTable, ByVal Fixed_ID As String) As Integer
-            Return Me.FillRows(dataTable, Fixed_ID, True)
+            Return Me.FillByKey(dataTable, Fixed_ID)
         End Function
     End Class
 
