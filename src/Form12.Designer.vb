@@ -266,6 +266,7 @@ Partial Class Form12
         '
         Me.Fixed_IDToolStripTextBox.Name = "Fixed_IDToolStripTextBox"
         Me.Fixed_IDToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.Fixed_IDToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'FillByFIDToolStripButton
         '

@@ -6,6 +6,10 @@ Public Class Form13
             ' not see the typed values.
             Me.FixedBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
+            ' The form stays open; a new blank row under the boxes makes the next save add a record.
+            ' MoveLast puts the boxes on it, since Mono's AddNew leaves them on the row just saved.
+            Me.FixedBindingSource.AddNew()
+            Me.FixedBindingSource.MoveLast()
         Catch ex As Exception
             ' Any exception from saving shows this same warning, not only empty fields.
             MessageBox.Show("Empty fields, field must be entered", "Cyratro Establishment", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -8,7 +8,9 @@ Public Class Form2
             Me.For_SaleBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
             Form3.Show()
-            Me.Hide()
+            ' Close ends this instance, so the next Add from the menu opens a fresh form whose Load
+            ' makes a new blank row.
+            Me.Close()
         Catch ex As Exception
             MessageBox.Show("Empty fields, field must be entered", "Greenfield Holdings", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try

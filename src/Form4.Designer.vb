@@ -257,6 +257,7 @@ Partial Class Form4
         '
         Me.Land_IDToolStripTextBox.Name = "Land_IDToolStripTextBox"
         Me.Land_IDToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.Land_IDToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'FillByGIDToolStripButton
         '

@@ -255,6 +255,7 @@ Partial Class Form5
         '
         Me.Sale_IDToolStripTextBox.Name = "Sale_IDToolStripTextBox"
         Me.Sale_IDToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.Sale_IDToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'FillBySIDToolStripButton
         '

@@ -247,6 +247,7 @@ Partial Class Form6
         '
         Me.REG_IDToolStripTextBox.Name = "REG_IDToolStripTextBox"
         Me.REG_IDToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.REG_IDToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'FillByRIDToolStripButton
         '

@@ -17,7 +17,9 @@ Public Class Form7
             Me.General_LandsBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
             Form3.Show()
-            Me.Hide()
+            ' Close ends this instance, so the next Add from the menu opens a fresh form whose Load
+            ' makes a new blank row.
+            Me.Close()
         Catch ex As Exception
             ' Any validation or database exception ends here, and the form stays open.
             MessageBox.Show("Empty fields, field must be entered",

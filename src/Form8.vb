@@ -7,7 +7,9 @@ Public Class Form8
             Me.RegistrationBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
             Form3.Show()
-            Me.Hide()
+            ' Close ends this instance, so the next Add from the menu opens a fresh form whose Load
+            ' makes a new blank row.
+            Me.Close()
         Catch ex As Exception
             ' Any save failure lands here, and the form stays open.
             MessageBox.Show("Empty fields, field must be entered",

@@ -24,12 +24,14 @@ Namespace Microsoft.Reporting.WinForms
             End Get
         End Property
 
-        ' Copies the first data source's columns and rows into the grid.
+        ' Copies the first data source's columns and rows into the grid, leaving out the list-valued
+        ' properties that a row's child relations add.
         Public Sub RefreshReport()
             Dim table As New DataTable()
             If _localReport.DataSources.Count > 0 Then
                 Dim list As IList = ListBindingHelper.GetList(_localReport.DataSources(0).Value)
-                Dim columns As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(list)
+                Dim columns As PropertyDescriptor() = (From column As PropertyDescriptor In ListBindingHelper.GetListItemProperties(list)
+                                                       Where Not GetType(IBindingList).IsAssignableFrom(column.PropertyType)).ToArray()
                 For Each column As PropertyDescriptor In columns
                     table.Columns.Add(column.Name)
                 Next

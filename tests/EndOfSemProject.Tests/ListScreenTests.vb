@@ -16,11 +16,13 @@ Public Class ListScreenTests
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(0).Value)).ToArray()
     End Function
 
-    'Shows both rows, finds the second by its ID and previews it, going back with Previous, then
-    'searches an empty ID, which warns and empties the grid. Returns what the preview form read.
+    'Shows both rows and an ID box wide enough to click into, finds the second row by its ID and
+    'previews it, going back with Previous, then searches an empty ID, which warns and empties the
+    'grid. Returns what the preview form read.
     Private Shared Function ListSearchAndPreview(ByVal ui As Ui, ByVal screen As Form, ByVal grid As DataGridView, ByVal idBox As ToolStripTextBox,
                                                  ByVal search As ToolStripButton, ByVal previewColumn As Integer, ByVal read As Func(Of Form, String)) As String
         screen.Show()
+        Assert.True(idBox.Width >= 100, "The ID box is " & idBox.Width & " pixels wide")
         Dim id As String = Ids(grid).Last()
         Assert.Equal(2, grid.Rows.Count)
         idBox.Text = id

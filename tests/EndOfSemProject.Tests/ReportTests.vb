@@ -11,14 +11,18 @@ Public Class ReportTests
                 'A row added after the list screen loaded is in the report too.
                 My.MyProject.Forms.Form4.Show()
                 Database.Execute("INSERT INTO [General Lands] ([Land_ID]) VALUES ('L3')")
-                Dim printShows As Action(Of ToolStripMenuItem, Func(Of Form), String()) =
-                    Sub(item, report, ids)
+                Dim printShows As Func(Of ToolStripMenuItem, Func(Of Form), String(), DataGridView) =
+                    Function(item, report, ids)
                         item.PerformClick()
                         Assert.True(report.Invoke().Visible)
                         Dim viewer = report.Invoke().Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer)().Single()
-                        Assert.Equal(ids, ListScreenTests.Ids(viewer.Controls.OfType(Of DataGridView)().Single()))
-                    End Sub
-                printShows(My.MyProject.Forms.Form4.ToolStripMenuItem1, Function() My.MyProject.Forms.Reportvieweer, {"L1", "L2", "L3"})
+                        Dim grid As DataGridView = viewer.Controls.OfType(Of DataGridView)().Single()
+                        Assert.Equal(ids, ListScreenTests.Ids(grid))
+                        Return grid
+                    End Function
+                'The table's own columns, and none for its child relations.
+                Assert.Equal({"Land_ID", "Land_Type", "Land_Size", "Location", "District", "Region", "Registered"},
+                             printShows(My.MyProject.Forms.Form4.ToolStripMenuItem1, Function() My.MyProject.Forms.Reportvieweer, {"L1", "L2", "L3"}).Columns.Cast(Of DataGridViewColumn)().Select(Function(column) column.HeaderText))
                 printShows(My.MyProject.Forms.Form5.PrintToolStripMenuItem, Function() My.MyProject.Forms.reportviewer, {"S1"})
                 printShows(My.MyProject.Forms.Form6.ToolStripMenuItem2, Function() My.MyProject.Forms.reportviewer1, {"R1"})
                 printShows(My.MyProject.Forms.Form12.PrintToolStripMenuItem, Function() My.MyProject.Forms.reportviewer2, {"F1", "F2"})
