@@ -215,7 +215,7 @@ Partial Class Form9
         '
         'RegisteredCheckBox
         '
-        Me.RegisteredCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.General_LandsBindingSource, "Registered", True))
+        Me.RegisteredCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.General_LandsBindingSource, "Registered", True))
         Me.RegisteredCheckBox.Location = New System.Drawing.Point(148, 202)
         Me.RegisteredCheckBox.Name = "RegisteredCheckBox"
         Me.RegisteredCheckBox.Size = New System.Drawing.Size(104, 24)

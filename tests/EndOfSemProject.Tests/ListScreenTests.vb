@@ -2,8 +2,8 @@ Public Class ListScreenTests
 
     Public Sub New()
         Database.UseFresh()
-        Database.Execute("INSERT INTO [General Lands] VALUES ('L1', 'Residential', '100', 'Accra', 'East', 'Greater Accra', 1);
-                          INSERT INTO [General Lands] VALUES ('L2', 'Farm', '5', 'Kumasi', 'West', 'Ashanti', 0);
+        Database.Execute("INSERT INTO [General Lands] VALUES ('L1', 'Residential', '100', 'Accra', 'East', 'Greater Accra', 0);
+                          INSERT INTO [General Lands] VALUES ('L2', 'Farm', '5', 'Kumasi', 'West', 'Ashanti', 1);
                           INSERT INTO [For Sale] VALUES ('S1', 'L1', 'Accra', 'Ama', '5000', 'Residential');
                           INSERT INTO [For Sale] VALUES ('S2', 'L2', 'Kumasi', 'Yaw', '900', 'Farm');
                           INSERT INTO [Registration] VALUES ('R1', 'L1', 'Residential', '2024-05-01 00:00:00', 'Kofi');
@@ -47,8 +47,9 @@ Public Class ListScreenTests
         Ui.Run(
             Sub(ui)
                 Dim screen As Form4 = My.MyProject.Forms.Form4
-                Assert.Equal("Ashanti", ListSearchAndPreview(ui, screen, screen.General_LandsDataGridView, screen.Land_IDToolStripTextBox,
-                                                             screen.FillByGIDToolStripButton, 7, Function(dialog) CType(dialog, Form9).RegionTextBox.Text))
+                Assert.Equal("Ashanti, registered True", ListSearchAndPreview(ui, screen, screen.General_LandsDataGridView, screen.Land_IDToolStripTextBox,
+                                                             screen.FillByGIDToolStripButton, 7, Function(dialog) CType(dialog, Form9).RegionTextBox.Text &
+                                                                 ", registered " & CType(dialog, Form9).RegisteredCheckBox.Checked))
                 screen.Menu.PerformClick()
                 Assert.True(My.MyProject.Forms.Form3.Visible)
                 Assert.False(screen.Visible)
