@@ -2,10 +2,14 @@ Public Class Form12
     Private Sub FixedBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FixedBindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit the cell or row still being edited; without them UpdateAll
         ' would skip it. Mono's Validate does nothing, so the grid ends its cell edit itself.
-        Me.Validate()
-        Me.FixedDataGridView.EndEdit()
-        Me.FixedBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
+        Try
+            Me.Validate()
+            Me.FixedDataGridView.EndEdit()
+            Me.FixedBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.Land_Management_SystemDataSet)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 
@@ -36,7 +40,7 @@ Public Class Form12
     Private Sub FixedDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles FixedDataGridView.CellContentClick
         ' Column 5 is the Preview button column and cell 0 holds Fixed_ID, so reordering the grid
         ' columns breaks both indices.
-        If e.ColumnIndex = 5 Then
+        If e.ColumnIndex = 5 AndAlso e.RowIndex >= 0 Then
             Dim Index As Integer = e.RowIndex
             Dim selectedrow As DataGridViewRow
             selectedrow = FixedDataGridView.Rows(Index)
@@ -51,6 +55,7 @@ Public Class Form12
             frmDoc.Tag = value
 
             frmDoc.ShowDialog()
+            frmDoc.Dispose()
         End If
     End Sub
 

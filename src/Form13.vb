@@ -11,8 +11,8 @@ Public Class Form13
             Me.FixedBindingSource.AddNew()
             Me.FixedBindingSource.MoveLast()
         Catch ex As Exception
-            ' Any exception from saving shows this same warning, not only empty fields.
-            MessageBox.Show("Empty fields, field must be entered", "Cyratro Establishment", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            ' An empty ID shows this warning; any other failure shows its own message.
+            MessageBox.Show(If(Fixed_IDTextBox.Text = "", "Empty fields, field must be entered", ex.Message), "Cyratro Establishment", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
         End Try
     End Sub

@@ -12,7 +12,7 @@ Public Class Form2
             ' makes a new blank row.
             Me.Close()
         Catch ex As Exception
-            MessageBox.Show("Empty fields, field must be entered", "Greenfield Holdings", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show(If(Me.Sale_IDTextBox.Text = "", "Empty fields, field must be entered", ex.Message), "Greenfield Holdings", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 

@@ -33,8 +33,8 @@ Public Class Form4
     Private Sub General_LandsDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles General_LandsDataGridView.CellContentClick
 
         ' Index 7 is the Preview button column, eighth in the designer's column order; reordering
-        ' the columns means changing this number.
-        If e.ColumnIndex = 7 Then
+        ' the columns means changing this number. A click on the header row arrives with row index -1.
+        If e.ColumnIndex = 7 AndAlso e.RowIndex >= 0 Then
 
             Dim row_index = e.RowIndex
             Dim clickedGrid As DataGridViewRow = General_LandsDataGridView.Rows(row_index)
@@ -49,6 +49,7 @@ Public Class Form4
             preview.Tag = id
 
             preview.ShowDialog()
+            preview.Dispose()
 
         End If
 

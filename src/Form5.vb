@@ -33,7 +33,7 @@ Public Class Form5
 
         ' Index 6 is the Preview button column, the seventh in the designer's column list, so
         ' reordering the columns breaks this test.
-        If (e.ColumnIndex = 6) Then
+        If (e.ColumnIndex = 6 AndAlso e.RowIndex >= 0) Then
             Dim rowNo As Integer = e.RowIndex
             Dim Row As DataGridViewRow = For_SaleDataGridView.Rows(rowNo)
             ' Cell 0 holds Sale_ID, which Form10 receives through Tag.
@@ -42,6 +42,7 @@ Public Class Form5
             Dim P As New Form10()
             P.Tag = svalue
             P.ShowDialog()
+            P.Dispose()
         End If
 
     End Sub

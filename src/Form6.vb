@@ -50,7 +50,7 @@ Public Class Form6
     Private Sub RegistrationDataGridView_CellContentClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles RegistrationDataGridView.CellContentClick
         ' Index 5 is the Preview button column, the sixth column added in the designer; adding or
         ' reordering grid columns moves it.
-        If e.ColumnIndex = 5 Then
+        If e.ColumnIndex = 5 AndAlso e.RowIndex >= 0 Then
             Dim rowIndex As Integer = e.RowIndex
             Dim row As DataGridViewRow = Me.RegistrationDataGridView.Rows(rowIndex)
             ' Cell 0 holds REG_ID, and the preview form receives it only through its Tag.
@@ -59,6 +59,7 @@ Public Class Form6
             Dim form11 As New Form11()
             form11.Tag = REG_ID
             form11.ShowDialog()
+            form11.Dispose()
         End If
     End Sub
 

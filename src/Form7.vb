@@ -22,7 +22,7 @@ Public Class Form7
             Me.Close()
         Catch ex As Exception
             ' Any validation or database exception ends here, and the form stays open.
-            MessageBox.Show("Empty fields, field must be entered",
+            MessageBox.Show(If(Land_IDTextBox.Text = "", "Empty fields, field must be entered", ex.Message),
                             "Acme Lands", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return
         End Try

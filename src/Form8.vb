@@ -12,7 +12,7 @@ Public Class Form8
             Me.Close()
         Catch ex As Exception
             ' Any save failure lands here, and the form stays open.
-            MessageBox.Show("Empty fields, field must be entered",
+            MessageBox.Show(If(REG_IDTextBox.Text = "", "Empty fields, field must be entered", ex.Message),
 "Harbor Holdings", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub

@@ -25,11 +25,18 @@ Public Class Form9
         Dim font1 As New Font("Arial", 16, FontStyle.Regular)
         Dim receivedValue As String = CStr(Me.Tag)
 
-        ' FillByGID refills the table for this ID, and its return value is the number of rows
-        ' loaded, so that count is the text drawn.
-        Dim text As String = CStr(Me.General_LandsTableAdapter.FillByGID(Me.Land_Management_SystemDataSet.General_Lands, receivedValue))
+        ' FillByGID refills the table for this ID; the text drawn is each column of the land's record
+        ' with its value.
+        Me.General_LandsTableAdapter.FillByGID(Me.Land_Management_SystemDataSet.General_Lands, receivedValue)
+        Dim text As String = ""
+        For Each row As DataRow In Me.Land_Management_SystemDataSet.General_Lands.Rows
+            For Each column As DataColumn In Me.Land_Management_SystemDataSet.General_Lands.Columns
+                text &= column.ColumnName & ": " & row(column).ToString() & vbCrLf
+            Next
+        Next
 
         e.Graphics.DrawString(text, font1, Brushes.Black, 100, 100)
+        font1.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs)

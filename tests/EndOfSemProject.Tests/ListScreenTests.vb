@@ -94,6 +94,11 @@ Public Class ListScreenTests
                 screen.Show()
                 Dim grid As DataGridView = screen.FixedDataGridView
                 screen.BindingNavigatorAddNewItem.PerformClick()
+                grid.CurrentCell = grid.Rows(2).Cells(0)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = "F1"
+                screen.FixedBindingNavigatorSaveItem.PerformClick()
+                Assert.Equal({"Column 'Fixed_ID' is constrained to be unique.  Value 'F1' is already present."}, ui.Messages)
                 grid.Rows(2).Cells(0).Value = "F3"
                 grid.Rows(2).Cells(2).Value = "Ho"
                 screen.FixedBindingSource.Position = 1
