@@ -60,7 +60,7 @@ Public Class Form12
     End Sub
 
     Private Sub PrintToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintToolStripMenuItem.Click
-        reportviewer2.Show()
+        FixedReport.Show()
 
     End Sub
 

@@ -84,7 +84,7 @@ Public Class Form4
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
-        Reportvieweer.Show()
+        GeneralLandsReport.Show()
 
 
     End Sub

@@ -52,7 +52,7 @@ Public Class Form5
         Me.Hide()
     End Sub
     Private Sub PrintToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintToolStripMenuItem.Click
-        reportviewer.Show()
+        ForSaleReport.Show()
     End Sub
 
 End Class

@@ -70,6 +70,6 @@ Public Class Form6
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
-        reportviewer1.Show()
+        RegistrationReport.Show()
     End Sub
 End Class

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Reportvieweer
+Partial Class FixedReport
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -24,18 +24,18 @@ Partial Class Reportvieweer
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
-        Me.General_LandsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.FixedBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Land_Management_SystemDataSet = New EndOfSemProject.Land_Management_SystemDataSet()
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
-        Me.General_LandsTableAdapter = New EndOfSemProject.Land_Management_SystemDataSetTableAdapters.General_LandsTableAdapter()
-        CType(Me.General_LandsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.FixedTableAdapter = New EndOfSemProject.Land_Management_SystemDataSetTableAdapters.FixedTableAdapter()
+        CType(Me.FixedBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Land_Management_SystemDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'General_LandsBindingSource
+        'FixedBindingSource
         '
-        Me.General_LandsBindingSource.DataMember = "General Lands"
-        Me.General_LandsBindingSource.DataSource = Me.Land_Management_SystemDataSet
+        Me.FixedBindingSource.DataMember = "Fixed"
+        Me.FixedBindingSource.DataSource = Me.Land_Management_SystemDataSet
         '
         'Land_Management_SystemDataSet
         '
@@ -46,33 +46,33 @@ Partial Class Reportvieweer
         '
         Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
         ReportDataSource1.Name = "DataSet1"
-        ReportDataSource1.Value = Me.General_LandsBindingSource
+        ReportDataSource1.Value = Me.FixedBindingSource
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
         Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
         Me.ReportViewer1.Name = "ReportViewer1"
         Me.ReportViewer1.Size = New System.Drawing.Size(800, 450)
         Me.ReportViewer1.TabIndex = 0
         '
-        'General_LandsTableAdapter
+        'FixedTableAdapter
         '
-        Me.General_LandsTableAdapter.ClearBeforeFill = True
+        Me.FixedTableAdapter.ClearBeforeFill = True
         '
-        'Reportvieweer
+        'FixedReport
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(800, 450)
         Me.Controls.Add(Me.ReportViewer1)
-        Me.Name = "Reportvieweer"
-        Me.Text = "General Lands Report"
-        CType(Me.General_LandsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Name = "FixedReport"
+        Me.Text = "Fixed Report"
+        CType(Me.FixedBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Land_Management_SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
 
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
-    Friend WithEvents General_LandsBindingSource As BindingSource
+    Friend WithEvents FixedBindingSource As BindingSource
     Friend WithEvents Land_Management_SystemDataSet As Land_Management_SystemDataSet
-    Friend WithEvents General_LandsTableAdapter As Land_Management_SystemDataSetTableAdapters.General_LandsTableAdapter
+    Friend WithEvents FixedTableAdapter As Land_Management_SystemDataSetTableAdapters.FixedTableAdapter
 End Class

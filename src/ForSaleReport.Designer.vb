@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class reportviewer
+Partial Class ForSaleReport
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -57,13 +57,13 @@ Partial Class reportviewer
         '
         Me.For_SaleTableAdapter.ClearBeforeFill = True
         '
-        'reportviewer
+        'ForSaleReport
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(800, 450)
         Me.Controls.Add(Me.ReportViewer1)
-        Me.Name = "reportviewer"
+        Me.Name = "ForSaleReport"
         Me.Text = "For Sale Report"
         CType(Me.For_SaleBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Land_Management_SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit()

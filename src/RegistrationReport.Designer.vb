@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class reportviewer2
+Partial Class RegistrationReport
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -24,18 +24,18 @@ Partial Class reportviewer2
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
-        Me.FixedBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.RegistrationBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Land_Management_SystemDataSet = New EndOfSemProject.Land_Management_SystemDataSet()
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
-        Me.FixedTableAdapter = New EndOfSemProject.Land_Management_SystemDataSetTableAdapters.FixedTableAdapter()
-        CType(Me.FixedBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.RegistrationTableAdapter = New EndOfSemProject.Land_Management_SystemDataSetTableAdapters.RegistrationTableAdapter()
+        CType(Me.RegistrationBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Land_Management_SystemDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'FixedBindingSource
+        'RegistrationBindingSource
         '
-        Me.FixedBindingSource.DataMember = "Fixed"
-        Me.FixedBindingSource.DataSource = Me.Land_Management_SystemDataSet
+        Me.RegistrationBindingSource.DataMember = "Registration"
+        Me.RegistrationBindingSource.DataSource = Me.Land_Management_SystemDataSet
         '
         'Land_Management_SystemDataSet
         '
@@ -46,33 +46,33 @@ Partial Class reportviewer2
         '
         Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
         ReportDataSource1.Name = "DataSet1"
-        ReportDataSource1.Value = Me.FixedBindingSource
+        ReportDataSource1.Value = Me.RegistrationBindingSource
         Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
         Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
         Me.ReportViewer1.Name = "ReportViewer1"
         Me.ReportViewer1.Size = New System.Drawing.Size(800, 450)
         Me.ReportViewer1.TabIndex = 0
         '
-        'FixedTableAdapter
+        'RegistrationTableAdapter
         '
-        Me.FixedTableAdapter.ClearBeforeFill = True
+        Me.RegistrationTableAdapter.ClearBeforeFill = True
         '
-        'reportviewer2
+        'RegistrationReport
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(800, 450)
         Me.Controls.Add(Me.ReportViewer1)
-        Me.Name = "reportviewer2"
-        Me.Text = "Fixed Report"
-        CType(Me.FixedBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Name = "RegistrationReport"
+        Me.Text = "Registration Report"
+        CType(Me.RegistrationBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Land_Management_SystemDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
 
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
-    Friend WithEvents FixedBindingSource As BindingSource
+    Friend WithEvents RegistrationBindingSource As BindingSource
     Friend WithEvents Land_Management_SystemDataSet As Land_Management_SystemDataSet
-    Friend WithEvents FixedTableAdapter As Land_Management_SystemDataSetTableAdapters.FixedTableAdapter
+    Friend WithEvents RegistrationTableAdapter As Land_Management_SystemDataSetTableAdapters.RegistrationTableAdapter
 End Class
