@@ -31,7 +31,7 @@ Public Class Form12
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub MenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuToolStripMenuItem.Click
         Form3.Show()
         ' Hide keeps this form and its unsaved edits in memory.
         Me.Hide()

@@ -46,14 +46,14 @@ Partial Class Form4
         Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.Preview = New System.Windows.Forms.DataGridViewButtonColumn()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.Menu = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FillByGIDToolStrip = New System.Windows.Forms.ToolStrip()
         Me.Land_IDToolStripLabel = New System.Windows.Forms.ToolStripLabel()
         Me.Land_IDToolStripTextBox = New System.Windows.Forms.ToolStripTextBox()
         Me.FillByGIDToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.General_LandsTableAdapter = New EndOfSemProject.Land_Management_SystemDataSetTableAdapters.General_LandsTableAdapter()
         Me.TableAdapterManager = New EndOfSemProject.Land_Management_SystemDataSetTableAdapters.TableAdapterManager()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         CType(Me.General_LandsBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.General_LandsBindingNavigator.SuspendLayout()
         CType(Me.General_LandsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -225,18 +225,18 @@ Partial Class Form4
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Menu, Me.ToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuToolStripMenuItem, Me.PrintToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(979, 24)
         Me.MenuStrip1.TabIndex = 4
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'Menu
+        'MenuToolStripMenuItem
         '
-        Me.Menu.Name = "Menu"
-        Me.Menu.Size = New System.Drawing.Size(50, 20)
-        Me.Menu.Text = "Menu"
+        Me.MenuToolStripMenuItem.Name = "MenuToolStripMenuItem"
+        Me.MenuToolStripMenuItem.Size = New System.Drawing.Size(50, 20)
+        Me.MenuToolStripMenuItem.Text = "Menu"
         '
         'FillByGIDToolStrip
         '
@@ -279,11 +279,11 @@ Partial Class Form4
         Me.TableAdapterManager.RegistrationTableAdapter = Nothing
         Me.TableAdapterManager.UpdateOrder = EndOfSemProject.Land_Management_SystemDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
-        'ToolStripMenuItem1
+        'PrintToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(44, 20)
-        Me.ToolStripMenuItem1.Text = "Print"
+        Me.PrintToolStripMenuItem.Name = "PrintToolStripMenuItem"
+        Me.PrintToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.PrintToolStripMenuItem.Text = "Print"
         '
         'Form4
         '
@@ -336,10 +336,10 @@ Partial Class Form4
     Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
     Friend WithEvents MenuStrip1 As MenuStrip
-    Friend WithEvents Menu As ToolStripMenuItem
+    Friend WithEvents MenuToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FillByGIDToolStrip As ToolStrip
     Friend WithEvents Land_IDToolStripLabel As ToolStripLabel
     Friend WithEvents Land_IDToolStripTextBox As ToolStripTextBox
     Friend WithEvents FillByGIDToolStripButton As ToolStripButton
-    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem As ToolStripMenuItem
 End Class

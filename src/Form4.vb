@@ -55,7 +55,7 @@ Public Class Form4
 
     End Sub
 
-    Private Sub Menu_Click(sender As Object, e As EventArgs) Handles Menu.Click
+    Private Sub MenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuToolStripMenuItem.Click
         ' Hiding rather than closing keeps this form and its loaded rows for the next Show.
         Form3.Show()
         Me.Hide()
@@ -83,7 +83,7 @@ Public Class Form4
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub PrintToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintToolStripMenuItem.Click
         GeneralLandsReport.Show()
 
 

@@ -46,7 +46,7 @@ Public Class Form5
         End If
 
     End Sub
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub MenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuToolStripMenuItem.Click
         ' Hiding keeps this form and its loaded rows alive for the next Show.
         Form3.Show()
         Me.Hide()

@@ -43,7 +43,7 @@ Public Class Form9
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub MenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuToolStripMenuItem.Click
         ' Closing ends this preview's ShowDialog; Mono keeps a hidden modal form running.
         Form3.Show()
         Me.Close()

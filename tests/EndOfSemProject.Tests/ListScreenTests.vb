@@ -50,7 +50,7 @@ Public Class ListScreenTests
                 Assert.Equal("Ashanti, registered True", ListSearchAndPreview(ui, screen, screen.General_LandsDataGridView, screen.Land_IDToolStripTextBox,
                                                              screen.FillByGIDToolStripButton, 7, Function(dialog) CType(dialog, Form9).RegionTextBox.Text &
                                                                  ", registered " & CType(dialog, Form9).RegisteredCheckBox.Checked))
-                screen.Menu.PerformClick()
+                screen.MenuToolStripMenuItem.PerformClick()
                 Assert.True(My.MyProject.Forms.Form3.Visible)
                 Assert.False(screen.Visible)
             End Sub)

@@ -22,9 +22,9 @@ Public Class ReportTests
                     End Function
                 'The table's own columns, and none for its child relations.
                 Assert.Equal({"Land_ID", "Land_Type", "Land_Size", "Location", "District", "Region", "Registered"},
-                             printShows(My.MyProject.Forms.Form4.ToolStripMenuItem1, Function() My.MyProject.Forms.GeneralLandsReport, {"L1", "L2", "L3"}).Columns.Cast(Of DataGridViewColumn)().Select(Function(column) column.HeaderText))
+                             printShows(My.MyProject.Forms.Form4.PrintToolStripMenuItem, Function() My.MyProject.Forms.GeneralLandsReport, {"L1", "L2", "L3"}).Columns.Cast(Of DataGridViewColumn)().Select(Function(column) column.HeaderText))
                 printShows(My.MyProject.Forms.Form5.PrintToolStripMenuItem, Function() My.MyProject.Forms.ForSaleReport, {"S1"})
-                printShows(My.MyProject.Forms.Form6.ToolStripMenuItem2, Function() My.MyProject.Forms.RegistrationReport, {"R1"})
+                printShows(My.MyProject.Forms.Form6.PrintToolStripMenuItem, Function() My.MyProject.Forms.RegistrationReport, {"R1"})
                 printShows(My.MyProject.Forms.Form12.PrintToolStripMenuItem, Function() My.MyProject.Forms.FixedReport, {"F1", "F2"})
             End Sub)
     End Sub
