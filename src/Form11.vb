@@ -9,11 +9,11 @@ Public Class Form11
     Private Sub Form11_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The caller must set Tag to the registration ID before showing this form; it is converted
         ' to String here.
-        Dim x As String = Me.Tag
+        Dim RID As String = Me.Tag
 
 
         ' ClearBeforeFill is on, so the table holds only rows for this ID.
-        Me.RegistrationTableAdapter.FillByRID(Me.Land_Management_SystemDataSet.Registration, x)
+        Me.RegistrationTableAdapter.FillByRID(Me.Land_Management_SystemDataSet.Registration, RID)
 
     End Sub
 

@@ -45,17 +45,17 @@ Public Class Form12
             Dim selectedrow As DataGridViewRow
             selectedrow = FixedDataGridView.Rows(Index)
 
-            Dim Docu As DataGridViewCell
-            Docu = selectedrow.Cells(0)
+            Dim cell As DataGridViewCell
+            cell = selectedrow.Cells(0)
 
-            Dim value As String = Docu.Value
+            Dim value As String = cell.Value
 
 
-            Dim frmDoc As New Form15()
-            frmDoc.Tag = value
+            Dim preview As New Form15()
+            preview.Tag = value
 
-            frmDoc.ShowDialog()
-            frmDoc.Dispose()
+            preview.ShowDialog()
+            preview.Dispose()
         End If
     End Sub
 

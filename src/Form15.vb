@@ -9,8 +9,8 @@ Public Class Form15
     Private Sub Form15_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The caller must set Tag to the fixed ID before this form first shows; Load runs once, so
         ' later Tag changes never reload.
-        Dim fix As String = Me.Tag
-        Me.FixedTableAdapter.FillByFID(Me.Land_Management_SystemDataSet.Fixed, fix)
+        Dim FID As String = Me.Tag
+        Me.FixedTableAdapter.FillByFID(Me.Land_Management_SystemDataSet.Fixed, FID)
 
     End Sub
 

@@ -69,10 +69,7 @@ Public Class Form4
             ' unmatched ID leaves the grid empty.
             returnValue = Me.General_LandsTableAdapter.FillByGID(Me.Land_Management_SystemDataSet.General_Lands, Land_IDToolStripTextBox.Text)
             If returnValue = 0 Then
-                Dim caption As String
-
-                caption = "Land Registry Office"
-                MessageBox.Show("Enter the right ID", caption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show("Enter the right ID", "Land Registry Office", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                 Exit Sub
             End If

@@ -39,10 +39,10 @@ Public Class Form5
             ' Cell 0 holds Sale_ID, which Form10 receives through Tag.
             Dim Cell As DataGridViewCell = Row.Cells(0)
             Dim svalue As String = Cell.Value
-            Dim P As New Form10()
-            P.Tag = svalue
-            P.ShowDialog()
-            P.Dispose()
+            Dim preview As New Form10()
+            preview.Tag = svalue
+            preview.ShowDialog()
+            preview.Dispose()
         End If
 
     End Sub

@@ -56,10 +56,10 @@ Public Class Form6
             ' Cell 0 holds REG_ID, and the preview form receives it only through its Tag.
             Dim cell As DataGridViewCell = row.Cells(0)
             Dim REG_ID As String = cell.Value
-            Dim form11 As New Form11()
-            form11.Tag = REG_ID
-            form11.ShowDialog()
-            form11.Dispose()
+            Dim preview As New Form11()
+            preview.Tag = REG_ID
+            preview.ShowDialog()
+            preview.Dispose()
         End If
     End Sub
 
